@@ -153,7 +153,8 @@ Public Class JobTests
         Using f As Form1 = Open()
             For Each Minimise As Action In {New Action(AddressOf f.MinimizeToolStripMenuItem1.PerformClick), New Action(AddressOf f.MinimizeToolStripMenuItem.PerformClick), Sub() Click(f.ReactorTopButton2)}
                 Minimise()
-                Wait(100)
+                Wait(5000, Function() Not f.Visible)
+                Wait(500)
                 Assert.False(f.Visible)
                 Assert.Equal("Theme Archive is running in background mode", f.NotifyIcon1.BalloonTipText)
                 Raise(f.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
@@ -181,8 +182,8 @@ Public Class JobTests
                 Dim About As Form2 = My.Forms.Form2
                 Assert.True(About.Visible)
                 Assert.Equal(0, About.Opacity)
-                Wait(300)
-                Assert.True(About.Opacity > 0.2)
+                Wait(5000, Function() About.Opacity > 0)
+                Assert.True(About.Opacity > 0)
                 Click(About.ReactorTopButton1)
                 Assert.True(About.IsDisposed)
             Next

@@ -28,10 +28,10 @@ Module Ui
         Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Lets timers and painting run for a while.</summary>
-    Sub Wait(ByVal ms As Integer)
+    ''' <summary>Lets timers, painting and the window manager run for ms, or until done holds.</summary>
+    Sub Wait(ByVal ms As Integer, Optional ByVal done As Func(Of Boolean) = Nothing)
         Dim Until As Date = Now.AddMilliseconds(ms)
-        Do While Now < Until
+        Do While Now < Until AndAlso (done Is Nothing OrElse Not done())
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
