@@ -28,11 +28,6 @@ Public Class ReactorTheme
         End Using
     End Sub
 
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
-    End Sub
-
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         MyBase.OnMouseDown(e)
         If e.Button = MouseButtons.Left AndAlso e.Y < TitleHeight Then
@@ -83,11 +78,6 @@ Public Class ReactorGroupBox
             e.Graphics.DrawString(Text, Font, Title, 6, (22 - Font.Height) \ 2)
         End Using
     End Sub
-
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
-    End Sub
 End Class
 
 ''' <summary>
@@ -108,11 +98,6 @@ Public Class ReactorButton
             e.Graphics.DrawRectangle(Frame, 0, 0, Width - 1, Height - 1)
         End Using
         TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
-    End Sub
-
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
     End Sub
 End Class
 
