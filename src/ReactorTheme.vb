@@ -62,7 +62,6 @@ Public Class ReactorGroupBox
 
     Public Sub New()
         SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
-        BackColor = Color.FromArgb(33, 33, 33)
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
@@ -88,7 +87,6 @@ Public Class ReactorButton
 
     Public Sub New()
         SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
-        BackColor = Color.FromArgb(38, 38, 38)
         ForeColor = Color.White
     End Sub
 
@@ -123,8 +121,6 @@ Public Class ReactorTopButton
 
     Public Sub New()
         SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
-        BackColor = Color.FromArgb(38, 38, 38)
-        Size = New Size(17, 17)
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)

@@ -17,22 +17,17 @@ Public Class BranchTests
     <Fact>
     Sub CancelInASaveDialogWritesNothing()
         Using f As Form1 = Open()
-            Dim Here As String = Environment.CurrentDirectory
             Environment.CurrentDirectory = TempDir()
-            Try
-                f.ListBox1.SelectedItem = "iBlack Theme"
-                For Each Save As Action In {Sub() Click(f.ReactorButton1), New Action(AddressOf f.ThemeBasesToolStripMenuItem.PerformClick), New Action(AddressOf f.SaveImageToolStripMenuItem.PerformClick)}
-                    f.NotifyIcon1.BalloonTipText = ""
-                    Using Answer(Reply("Cancel"))
-                        Save()
-                    End Using
-                    Assert.NotNull(Shown)
-                    Assert.Empty(Directory.GetFileSystemEntries("."))
-                    Assert.Equal("", f.NotifyIcon1.BalloonTipText)
-                Next
-            Finally
-                Environment.CurrentDirectory = Here
-            End Try
+            f.ListBox1.SelectedItem = "iBlack Theme"
+            For Each Save As Action In {Sub() Click(f.ReactorButton1), New Action(AddressOf f.ThemeBasesToolStripMenuItem.PerformClick), New Action(AddressOf f.SaveImageToolStripMenuItem.PerformClick)}
+                f.NotifyIcon1.BalloonTipText = ""
+                Using Answer(Reply("Cancel"))
+                    Save()
+                End Using
+                Assert.NotNull(Shown)
+                Assert.Empty(Directory.GetFileSystemEntries("."))
+                Assert.Equal("", f.NotifyIcon1.BalloonTipText)
+            Next
         End Using
     End Sub
 
@@ -51,19 +46,14 @@ Public Class BranchTests
     <Fact>
     Sub SaveAllIntoAnUnwritableFolderShowsItsMessage()
         Using f As Form1 = Open()
-            Dim Here As String = Environment.CurrentDirectory
             Environment.CurrentDirectory = TempDir()
-            Try
-                File.WriteAllText("C:\Documents and Settings\All Users\Desktop\Visual Basic Themes", "a file where the folder goes")
-                f.NotifyIcon1.BalloonTipText = ""
-                Using Answer(Reply("OK"))
-                    Click(f.ReactorButton2)
-                End Using
-                Assert.Equal("Couldn't save files, please try again", Shown)
-                Assert.Equal("", f.NotifyIcon1.BalloonTipText)
-            Finally
-                Environment.CurrentDirectory = Here
-            End Try
+            File.WriteAllText("C:\Documents and Settings\All Users\Desktop\Visual Basic Themes", "a file where the folder goes")
+            f.NotifyIcon1.BalloonTipText = ""
+            Using Answer(Reply("OK"))
+                Click(f.ReactorButton2)
+            End Using
+            Assert.Equal("Couldn't save files, please try again", Shown)
+            Assert.Equal("", f.NotifyIcon1.BalloonTipText)
         End Using
     End Sub
 

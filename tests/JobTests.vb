@@ -50,20 +50,15 @@ Public Class JobTests
     <Fact>
     Sub SaveAllWritesEveryThemeAndTheReadme()
         Using f As Form1 = Open()
-            Dim Here As String = Environment.CurrentDirectory
             Environment.CurrentDirectory = TempDir()
-            Try
-                Click(f.ReactorButton2)
-                Dim Folder As String = "C:\Documents and Settings\All Users\Desktop\Visual Basic Themes"
-                Assert.True(Directory.Exists(Folder))
-                Assert.Equal(My.Resources.Readme, File.ReadAllText(Folder & "\Readme.txt"))
-                Assert.Equal(My.Resources.Zeus_Theme1, File.ReadAllText(Folder & "\Zeus Theme.vb"))
-                Assert.Equal(My.Resources.iBlackTheme, File.ReadAllBytes(Folder & "\iBlack Theme.vb"))
-                Assert.Equal(106, Directory.GetFiles(".", "*.vb").Length)
-                Assert.Equal("All the themes were saved on your Desktop", f.NotifyIcon1.BalloonTipText)
-            Finally
-                Environment.CurrentDirectory = Here
-            End Try
+            Click(f.ReactorButton2)
+            Dim Folder As String = "C:\Documents and Settings\All Users\Desktop\Visual Basic Themes"
+            Assert.True(Directory.Exists(Folder))
+            Assert.Equal(My.Resources.Readme, File.ReadAllText(Folder & "\Readme.txt"))
+            Assert.Equal(My.Resources.Zeus_Theme1, File.ReadAllText(Folder & "\Zeus Theme.vb"))
+            Assert.Equal(My.Resources.iBlackTheme, File.ReadAllBytes(Folder & "\iBlack Theme.vb"))
+            Assert.Equal(106, Directory.GetFiles(".", "*.vb").Length)
+            Assert.Equal("All the themes were saved on your Desktop", f.NotifyIcon1.BalloonTipText)
         End Using
     End Sub
 
