@@ -152,6 +152,7 @@ Partial Public Class Form1
         ' End ends the program without raising FormClosing, so the user is asked only once.
         Select Case MsgBox("Are you sure you would like to exit?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirm")
             Case MsgBoxResult.Yes
+                NotifyIcon1.Visible = False
                 End
         End Select
 

@@ -28,8 +28,9 @@ Partial Public Class Form1
         Dim ERes As MsgBoxResult = MsgBox("Are you sure you would like to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirm")
 
         ' The VB End statement stops the process at once. FormClosing, FormClosed and Dispose
-        ' handlers do not run, and the tray icon is not disposed here.
+        ' handlers do not run, so the tray icon is hidden first.
         If ERes = MsgBoxResult.Yes Then
+            NotifyIcon1.Visible = False
             End
         End If
     End Sub

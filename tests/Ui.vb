@@ -96,11 +96,13 @@ End Module
 ''' <summary>
 ''' The exit test runs this as a process of its own, because Yes in the exit box ends the process:
 ''' it opens Form1, exits through the way named by its argument and answers Yes, writing out the
-''' box's message, and then a second line only if the program is still running.
+''' box's message, and then a second line only if the program is still running or ends with its
+''' tray icon still shown.
 ''' </summary>
 Module Child
     Sub Main(ByVal args As String())
         Dim f As Form1 = Open()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If f.NotifyIcon1.Visible Then Console.WriteLine("tray icon left")
         Answer(Sub(d)
                    Reply("Yes")(d)
                    Console.WriteLine(Shown)
