@@ -46,8 +46,9 @@ Public Class BranchTests
     <Fact>
     Sub SaveAllIntoAnUnwritableFolderShowsItsMessage()
         Using f As Form1 = Open()
-            Environment.CurrentDirectory = TempDir()
-            File.WriteAllText("C:\Documents and Settings\All Users\Desktop\Visual Basic Themes", "a file where the folder goes")
+            Dim Desktop As String = TempDir()
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
+            File.WriteAllText(Path.Combine(Desktop, "Visual Basic Themes"), "a file where the folder goes")
             f.NotifyIcon1.BalloonTipText = ""
             Using Answer(Reply("OK"))
                 Click(f.ReactorButton2)

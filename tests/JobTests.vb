@@ -50,14 +50,16 @@ Public Class JobTests
     <Fact>
     Sub SaveAllWritesEveryThemeAndTheReadme()
         Using f As Form1 = Open()
-            Environment.CurrentDirectory = TempDir()
+            Dim Desktop As String = TempDir()
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
             Click(f.ReactorButton2)
-            Dim Folder As String = "C:\Documents and Settings\All Users\Desktop\Visual Basic Themes"
-            Assert.True(Directory.Exists(Folder))
-            Assert.Equal(My.Resources.Readme, File.ReadAllText(Folder & "\Readme.txt"))
-            Assert.Equal(My.Resources.Zeus_Theme1, File.ReadAllText(Folder & "\Zeus Theme.vb"))
-            Assert.Equal(My.Resources.iBlackTheme, File.ReadAllBytes(Folder & "\iBlack Theme.vb"))
-            Assert.Equal(106, Directory.GetFiles(".", "*.vb").Length)
+            Click(f.ReactorButton2)
+            Dim Folder As String = Path.Combine(Desktop, "Visual Basic Themes")
+            Assert.Equal(My.Resources.Readme, File.ReadAllText(Path.Combine(Folder, "Readme.txt")))
+            Assert.Equal(My.Resources.Zeus_Theme1, File.ReadAllText(Path.Combine(Folder, "Zeus Theme.vb")))
+            Assert.Equal(My.Resources.V2black, File.ReadAllText(Path.Combine(Folder, "The Black Theme.vb")))
+            Assert.Equal(My.Resources.iBlackTheme, File.ReadAllBytes(Path.Combine(Folder, "iBlack Theme.vb")))
+            Assert.Equal(106, Directory.GetFiles(Folder, "*.vb").Length)
             Assert.Equal("All the themes were saved on your Desktop", f.NotifyIcon1.BalloonTipText)
         End Using
     End Sub
