@@ -21,7 +21,7 @@ Partial Public Class Form1
             fileSav.Filter = "Windows Bitmap (BMP) |*.bmp " & "|Joint Photographic Experts Group (JPEG) |*.jpeg " & "|Portable Network Graphics (PNG) |*.png " & "|Graphics Interchange Format (GIF) |*.gif " & "|Tag Image File Format (TIFF) |*.tiff"
 
             If fileSav.ShowDialog = Windows.Forms.DialogResult.OK Then
-                PictureBox1.Image.Save(fileSav.FileName, Imaging.ImageFormat.Bmp)
+                PictureBox1.Image.Save(fileSav.FileName, Choose(fileSav.FilterIndex, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Png, Imaging.ImageFormat.Gif, Imaging.ImageFormat.Tiff))
                 NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
                 NotifyIcon1.BalloonTipTitle = "T3 VB Theme Archive 1.1"
                 NotifyIcon1.BalloonTipText = "Screenshot has been saved"
@@ -52,7 +52,7 @@ Partial Public Class Form1
             fileSav.Filter = "Windows Bitmap (BMP) |*.bmp " & "|Joint Photographic Experts Group (JPEG) |*.jpeg " & "|Portable Network Graphics (PNG) |*.png " & "|Graphics Interchange Format (GIF) |*.gif " & "|Tag Image File Format (TIFF) |*.tiff"
 
             If fileSav.ShowDialog = Windows.Forms.DialogResult.OK Then
-                PictureBox1.Image.Save(fileSav.FileName, Imaging.ImageFormat.Bmp)
+                PictureBox1.Image.Save(fileSav.FileName, Choose(fileSav.FilterIndex, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Png, Imaging.ImageFormat.Gif, Imaging.ImageFormat.Tiff))
                 NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
                 NotifyIcon1.BalloonTipTitle = "T3 VB Theme Archive 1.1"
                 NotifyIcon1.BalloonTipText = "Screenshot has been saved"

@@ -75,21 +75,21 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Sub BothPreviewMenusSaveTheShownPictureAsABitmap()
+    Sub BothPreviewMenusSaveTheShownPictureInTheChosenFormat()
         Using f As Form1 = Open()
             Dim Dir As String = TempDir()
             Dim Menu As ContextMenuStrip = f.PictureBox1.ContextMenuStrip
             Menu.Show(f.PictureBox1, New Point(20, 20))
-            Using Answer(SaveAs(Path.Combine(Dir, "menu.bmp")))
+            Using Answer(SaveAs(Path.Combine(Dir, "menu"), "Portable Network Graphics (PNG) "))
                 Menu.Items.OfType(Of ToolStripMenuItem)().Single(Function(i) i.Text = "Save image").PerformClick()
             End Using
             Assert.Equal("Adobe Theme", Shown)
-            Using Answer(SaveAs(Path.Combine(Dir, "settings.bmp")))
+            Using Answer(SaveAs(Path.Combine(Dir, "settings"), "Graphics Interchange Format (GIF) "))
                 f.SaveTheThemeScToolStripMenuItem.PerformClick()
             End Using
-            For Each Name As String In {"menu.bmp", "settings.bmp"}
-                Assert.Equal("BM", Text.Encoding.ASCII.GetString(File.ReadAllBytes(Path.Combine(Dir, Name)), 0, 2))
+            For Each Name As String In {"menu.png", "settings.gif"}
                 Using Saved As Image = Image.FromFile(Path.Combine(Dir, Name))
+                    Assert.Equal(If(Name.EndsWith("png"), Imaging.ImageFormat.Png, Imaging.ImageFormat.Gif), Saved.RawFormat)
                     Assert.Equal(f.PictureBox1.Image.Size, Saved.Size)
                 End Using
             Next

@@ -64,10 +64,11 @@ Module Ui
                End Sub
     End Function
 
-    Function SaveAs(ByVal file As String) As Action(Of Form)
+    Function SaveAs(ByVal file As String, Optional ByVal type As String = Nothing) As Action(Of Form)
         Return Sub(d)
                    Dim Name As ComboBox = d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                    Shown = Name.Text
+                   If type IsNot Nothing Then d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDownList).Text = type
                    Name.Text = file
                    Press(d, "Save")
                End Sub
