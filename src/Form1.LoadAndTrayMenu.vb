@@ -141,10 +141,10 @@ Partial Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         ' Each tick adds 0.03. Starting from 0 the form is fully opaque after 34 ticks (34 × 0.03
-        ' = 1.02), because Form.Opacity is capped at 1.0.
+        ' = 1.02), because Form.Opacity is capped at 1.0, and the fade then stops.
         Me.Opacity = Me.Opacity + 0.03
-        If Me.Opacity = 100 Then
-            Timer2.Enabled = False
+        If Me.Opacity = 1 Then
+            Timer1.Enabled = False
         End If
     End Sub
 

@@ -143,9 +143,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
-        If WindowState = FormWindowState.Minimized Then
+        ' A form that is already hidden is left alone: the rewrite below raises Resize once more,
+        ' and would otherwise repeat without end.
+        If WindowState = FormWindowState.Minimized AndAlso Visible Then
             ' Hiding takes the window off the taskbar, leaving the tray icon as the only way back.
             Me.Hide()
+            ' Under Mono the hidden window's state still reads as minimised, so the tray click's Show
+            ' would raise Resize here and hide it again. Reapplying the styles drops that mark.
+            UpdateStyles()
             NotifyIcon1.Visible = True
             NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
             NotifyIcon1.BalloonTipTitle = "T3 VB Theme Archive 1.1"

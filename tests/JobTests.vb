@@ -148,6 +148,9 @@ Public Class JobTests
     <Fact>
     Sub MinimiseHidesToTheTrayAndATrayClickBringsItBack()
         Using f As Form1 = Open()
+            ' A fade-in that never stopped would keep rewriting the window's state and race each minimise.
+            Wait(5000, Function() f.Opacity = 1)
+            Assert.False(f.Timer1.Enabled)
             For Each Minimise As Action In {New Action(AddressOf f.MinimizeToolStripMenuItem1.PerformClick), New Action(AddressOf f.MinimizeToolStripMenuItem.PerformClick), Sub() Click(f.ReactorTopButton2)}
                 Minimise()
                 Wait(5000, Function() Not f.Visible)
